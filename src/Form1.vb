@@ -1,0 +1,46 @@
+Public Class Form1
+    Dim randomValue As Integer
+    Public upperbound As Integer = 100
+    Public lowerbound As Integer = 1
+    Private Sub bSubmit_Click(sender As Object, e As EventArgs) Handles bSubmit.Click
+        If nudMain.Value < randomValue Then
+            l4.Text = "Hoeher!"
+        ElseIf nudMain.Value > randomValue Then
+            l4.Text = "Niedriger!"
+        ElseIf nudMain.Value = randomValue Then
+            ' Guessing stays locked until a new number is drawn.
+            l3.Visible = True
+            nudMain.Enabled = False
+            bSubmit.Enabled = False
+            bTmtn.Enabled = False
+            l4.ResetText()
+        End If
+    End Sub
+
+    Private Sub bNNumber_Click(sender As Object, e As EventArgs) Handles bNNumber.Click
+        ' Rnd returns a value in [0, 1), so the result runs from lowerbound to upperbound
+        ' inclusive. With 1 and 100, Int gives 0 to 99, plus 1.
+        randomValue = CInt(Int((upperbound - lowerbound + 1) * Rnd())) + lowerbound
+        bSubmit.Enabled = True
+        nudMain.Enabled = True
+        l3.Visible = False
+        bTmtn.Enabled = True
+        l4.ResetText()
+    End Sub
+
+    Private Sub bSettings_Click(sender As Object, e As EventArgs) Handles bSettings.Click
+        ' New bounds take effect only when the next number is drawn.
+        Form2.Show()
+        l4.ResetText()
+    End Sub
+
+    Private Sub bTmtn_Click(sender As Object, e As EventArgs) Handles bTmtn.Click
+        Dialog1.l2.Text = randomValue
+        Dialog1.Show()
+        l3.Visible = True
+        nudMain.Enabled = False
+        bSubmit.Enabled = False
+        bTmtn.Enabled = False
+        l4.Text = ""
+    End Sub
+End Class
