@@ -18,6 +18,7 @@ Public Class Form1
     End Sub
 
     Private Sub bNNumber_Click(sender As Object, e As EventArgs) Handles bNNumber.Click
+        Randomize()
         ' Rnd returns a value in [0, 1), so the result runs from lowerbound to upperbound
         ' inclusive. With 1 and 100, Int gives 0 to 99, plus 1.
         randomValue = CInt(Int((upperbound - lowerbound + 1) * Rnd())) + lowerbound

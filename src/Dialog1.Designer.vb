@@ -1,0 +1,38 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class Dialog1
+    Inherits System.Windows.Forms.Form
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.l2 = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'l2
+        '
+        Me.l2.AutoSize = True
+        Me.l2.Location = New System.Drawing.Point(12, 9)
+        Me.l2.Name = "l2"
+        Me.l2.Size = New System.Drawing.Size(0, 13)
+        Me.l2.TabIndex = 0
+        '
+        'Dialog1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(184, 31)
+        Me.Controls.Add(Me.l2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Dialog1"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.Text = "Die Loesung"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Public WithEvents l2 As Label
+End Class

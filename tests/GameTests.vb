@@ -1,0 +1,125 @@
+' Drives the forms as the program joins them: through the My.Forms default instances,
+' with PerformClick on the buttons of a shown Form1.
+Public Class GameTests
+    <Fact>
+    Public Sub ProgramStartsWithItsMainForm()
+        Using game = Diagnostics.Process.Start("mono", """" & GetType(Form1).Assembly.Location & """")
+            Threading.Thread.Sleep(4000)
+            Dim running = Not game.HasExited
+            If running Then game.Kill()
+            Assert.True(running)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GuessesSteeredByTheHintsReachTheNumberAndLockGuessing()
+        Dim game = StartForm1()
+        game.bNNumber.PerformClick()
+        Dim low = 1, high = 100
+        For attempt = 1 To 7
+            game.nudMain.Value = (low + high) \ 2
+            game.bSubmit.PerformClick()
+            If game.l4.Text = "Hoeher!" Then low = game.nudMain.Value + 1
+            If game.l4.Text = "Niedriger!" Then high = game.nudMain.Value - 1
+            If game.l3.Visible Then Exit For
+        Next
+        AssertLocked(game)
+    End Sub
+
+    <Fact>
+    Public Sub SolutionShowsTheDrawnNumberAndLocksGuessing()
+        Dim game = StartForm1()
+        game.bNNumber.PerformClick()
+        game.bTmtn.PerformClick()
+        Assert.True(MyProject.Forms.Dialog1.Visible)
+        Assert.InRange(CInt(MyProject.Forms.Dialog1.l2.Text), 1, 100)
+        AssertLocked(game)
+    End Sub
+
+    <Fact>
+    Public Sub SavedBoundsLimitGuessesAndEveryNumberDrawn()
+        Dim game = StartForm1()
+        game.bSettings.PerformClick()
+        Dim settings = MyProject.Forms.Form2
+        settings.nudMinNumber.Value = 4
+        settings.nudMaxNumber.Value = 5
+        settings.bSave.PerformClick()
+        Assert.True(settings.IsDisposed)
+        Assert.Equal({4, 5}, {game.lowerbound, game.upperbound})
+        Assert.Equal({4D, 5D}, {game.nudMain.Minimum, game.nudMain.Maximum})
+        Dim fours = 0
+        For draw = 1 To 30
+            game.bNNumber.PerformClick()
+            game.bTmtn.PerformClick()
+            Dim number = CInt(MyProject.Forms.Dialog1.l2.Text)
+            Assert.InRange(number, 4, 5)
+            If number = 4 Then fours += 1
+        Next
+        Assert.InRange(fours, 1, 29)
+    End Sub
+
+    <Fact>
+    Public Sub EqualOrCrossedBoundsGiveTheErrorBoxAndChangeNothing()
+        Dim game = StartForm1()
+        game.bSettings.PerformClick()
+        Dim settings = MyProject.Forms.Form2
+        For Each bounds In {({50, 50}), ({60, 50})}
+            settings.nudMinNumber.Value = bounds(0)
+            settings.nudMaxNumber.Value = bounds(1)
+            Assert.Equal("Nicht gueltig!", CaptionOfBoxShownBy(settings.bSave))
+            Assert.Equal({1, 100}, {game.lowerbound, game.upperbound})
+            Assert.Equal({1D, 100D}, {game.nudMain.Minimum, game.nudMain.Maximum})
+            Assert.True(settings.Visible)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NumbersDrawnFromTheRunTimesFixedSeedDifferFromRunToRun()
+        Assert.NotEqual(NumbersDrawnFromFixedSeed(), NumbersDrawnFromFixedSeed())
+    End Sub
+
+    ' Rnd(-1) sets the generator to one fixed seed, as every start of the program has.
+    Private Shared Function NumbersDrawnFromFixedSeed() As String
+        Rnd(-1)
+        Dim game = StartForm1()
+        Dim numbers = ""
+        For draw = 1 To 5
+            game.bNNumber.PerformClick()
+            game.bTmtn.PerformClick()
+            numbers &= MyProject.Forms.Dialog1.l2.Text & " "
+        Next
+        Return numbers
+    End Function
+
+    ' Fresh default instances, as at the program's start, with Form1 shown.
+    Private Shared Function StartForm1() As Form1
+        MyProject.Forms.Dialog1 = Nothing
+        MyProject.Forms.Form2 = Nothing
+        MyProject.Forms.Form1 = Nothing
+        MyProject.Forms.Form1.Show()
+        Return MyProject.Forms.Form1
+    End Function
+
+    Private Shared Sub AssertLocked(game As Form1)
+        Assert.True(game.l3.Visible)
+        Assert.False(game.nudMain.Enabled)
+        Assert.False(game.bSubmit.Enabled)
+        Assert.False(game.bTmtn.Enabled)
+    End Sub
+
+    ' Clicks the button and closes the modal box it shows, from a timer that runs in the box's loop.
+    Private Shared Function CaptionOfBoxShownBy(button As Button) As String
+        Dim caption As String = Nothing
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        closer.Stop()
+                                        Dim box = Application.OpenForms(Application.OpenForms.Count - 1)
+                                        caption = box.Text
+                                        box.Close()
+                                    End Sub
+            closer.Start()
+            button.PerformClick()
+        End Using
+        Return caption
+    End Function
+End Class
