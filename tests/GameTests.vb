@@ -29,10 +29,8 @@ Public Class GameTests
     <Fact>
     Public Sub SolutionShowsTheDrawnNumberAndLocksGuessing()
         Dim game = StartForm1()
-        game.bNNumber.PerformClick()
-        game.bTmtn.PerformClick()
+        Assert.InRange(RevealedNewNumber(game), 1, 100)
         Assert.True(MyProject.Forms.Dialog1.Visible)
-        Assert.InRange(CInt(MyProject.Forms.Dialog1.l2.Text), 1, 100)
         AssertLocked(game)
     End Sub
 
@@ -49,9 +47,7 @@ Public Class GameTests
         Assert.Equal({4D, 5D}, {game.nudMain.Minimum, game.nudMain.Maximum})
         Dim fours = 0
         For draw = 1 To 30
-            game.bNNumber.PerformClick()
-            game.bTmtn.PerformClick()
-            Dim number = CInt(MyProject.Forms.Dialog1.l2.Text)
+            Dim number = RevealedNewNumber(game)
             Assert.InRange(number, 4, 5)
             If number = 4 Then fours += 1
         Next
@@ -84,9 +80,7 @@ Public Class GameTests
         Dim game = StartForm1()
         Dim numbers = ""
         For draw = 1 To 5
-            game.bNNumber.PerformClick()
-            game.bTmtn.PerformClick()
-            numbers &= MyProject.Forms.Dialog1.l2.Text & " "
+            numbers &= RevealedNewNumber(game) & " "
         Next
         Return numbers
     End Function
@@ -98,6 +92,13 @@ Public Class GameTests
         MyProject.Forms.Form1 = Nothing
         MyProject.Forms.Form1.Show()
         Return MyProject.Forms.Form1
+    End Function
+
+    ' "Neue Zahl!", then "Sag mir die Loesung!": the number that Dialog1 shows.
+    Private Shared Function RevealedNewNumber(game As Form1) As Integer
+        game.bNNumber.PerformClick()
+        game.bTmtn.PerformClick()
+        Return CInt(MyProject.Forms.Dialog1.l2.Text)
     End Function
 
     Private Shared Sub AssertLocked(game As Form1)
