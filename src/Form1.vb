@@ -22,6 +22,9 @@ Public Class Form1
         ' Rnd returns a value in [0, 1), so the result runs from lowerbound to upperbound
         ' inclusive. With 1 and 100, Int gives 0 to 99, plus 1.
         randomValue = CInt(Int((upperbound - lowerbound + 1) * Rnd())) + lowerbound
+        ' Guesses are limited to the same range.
+        nudMain.Minimum = lowerbound
+        nudMain.Maximum = upperbound
         bSubmit.Enabled = True
         nudMain.Enabled = True
         l3.Visible = False

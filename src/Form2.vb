@@ -6,9 +6,6 @@ Public Class Form2
         Else
             Form1.upperbound = nudMaxNumber.Value
             Form1.lowerbound = nudMinNumber.Value
-            ' Guesses are limited to the same range.
-            Form1.nudMain.Minimum = nudMinNumber.Value
-            Form1.nudMain.Maximum = nudMaxNumber.Value
             Me.Close()
         End If
     End Sub

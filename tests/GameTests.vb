@@ -11,10 +11,19 @@ Public Class GameTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub GuessesSteeredByTheHintsReachTheNumberAndLockGuessing()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub GuessesSteeredByTheHintsReachTheNumberAndLockGuessing(boundsSavedInTheRound As Boolean)
         Dim game = StartForm1()
         game.bNNumber.PerformClick()
+        If boundsSavedInTheRound Then
+            ' Bounds that leave out the drawn number wait for the next draw.
+            game.bSettings.PerformClick()
+            MyProject.Forms.Form2.nudMaxNumber.Value = 200
+            MyProject.Forms.Form2.nudMinNumber.Value = 101
+            MyProject.Forms.Form2.bSave.PerformClick()
+        End If
         Dim low = 1, high = 100
         For attempt = 1 To 7
             game.nudMain.Value = (low + high) \ 2
@@ -44,7 +53,6 @@ Public Class GameTests
         settings.bSave.PerformClick()
         Assert.True(settings.IsDisposed)
         Assert.Equal({4, 5}, {game.lowerbound, game.upperbound})
-        Assert.Equal({4D, 5D}, {game.nudMain.Minimum, game.nudMain.Maximum})
         Dim fours = 0
         For draw = 1 To 30
             Dim number = RevealedNewNumber(game)
@@ -52,6 +60,7 @@ Public Class GameTests
             If number = 4 Then fours += 1
         Next
         Assert.InRange(fours, 1, 29)
+        Assert.Equal({4D, 5D}, {game.nudMain.Minimum, game.nudMain.Maximum})
     End Sub
 
     <Fact>
