@@ -17,13 +17,8 @@ Public Class GameTests
     Public Sub GuessesSteeredByTheHintsReachTheNumberAndLockGuessing(boundsSavedInTheRound As Boolean)
         Dim game = StartForm1()
         game.bNNumber.PerformClick()
-        If boundsSavedInTheRound Then
-            ' Bounds that leave out the drawn number wait for the next draw.
-            game.bSettings.PerformClick()
-            MyProject.Forms.Form2.nudMaxNumber.Value = 200
-            MyProject.Forms.Form2.nudMinNumber.Value = 101
-            MyProject.Forms.Form2.bSave.PerformClick()
-        End If
+        ' Bounds that leave out the drawn number wait for the next draw.
+        If boundsSavedInTheRound Then SettingsWithBounds(game, 101, 200).bSave.PerformClick()
         Dim low = 1, high = 100
         For attempt = 1 To 7
             game.nudMain.Value = (low + high) \ 2
@@ -46,10 +41,7 @@ Public Class GameTests
     <Fact>
     Public Sub SavedBoundsLimitGuessesAndEveryNumberDrawn()
         Dim game = StartForm1()
-        game.bSettings.PerformClick()
-        Dim settings = MyProject.Forms.Form2
-        settings.nudMinNumber.Value = 4
-        settings.nudMaxNumber.Value = 5
+        Dim settings = SettingsWithBounds(game, 4, 5)
         settings.bSave.PerformClick()
         Assert.True(settings.IsDisposed)
         Assert.Equal({4, 5}, {game.lowerbound, game.upperbound})
@@ -108,6 +100,14 @@ Public Class GameTests
         game.bNNumber.PerformClick()
         game.bTmtn.PerformClick()
         Return CInt(MyProject.Forms.Dialog1.l2.Text)
+    End Function
+
+    ' "Einstellungen", then both bounds entered in Form2, not yet saved.
+    Private Shared Function SettingsWithBounds(game As Form1, lower As Integer, upper As Integer) As Form2
+        game.bSettings.PerformClick()
+        MyProject.Forms.Form2.nudMinNumber.Value = lower
+        MyProject.Forms.Form2.nudMaxNumber.Value = upper
+        Return MyProject.Forms.Form2
     End Function
 
     Private Shared Sub AssertLocked(game As Form1)
