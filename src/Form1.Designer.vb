@@ -27,7 +27,7 @@ Partial Class Form1
         Me.bSubmit = New System.Windows.Forms.Button()
         Me.bNNumber = New System.Windows.Forms.Button()
         Me.l3 = New System.Windows.Forms.Label()
-        Me.l4 = New System.Windows.Forms.Label()
+        Me.lHint = New System.Windows.Forms.Label()
         Me.bSettings = New System.Windows.Forms.Button()
         Me.bTmtn = New System.Windows.Forms.Button()
         CType(Me.nudMain, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -83,13 +83,13 @@ Partial Class Form1
         Me.l3.Text = "Du hast es geschafft!"
         Me.l3.Visible = False
         '
-        'l4
+        'lHint
         '
-        Me.l4.AutoSize = True
-        Me.l4.Location = New System.Drawing.Point(15, 6)
-        Me.l4.Name = "l4"
-        Me.l4.Size = New System.Drawing.Size(0, 13)
-        Me.l4.TabIndex = 7
+        Me.lHint.AutoSize = True
+        Me.lHint.Location = New System.Drawing.Point(15, 6)
+        Me.lHint.Name = "lHint"
+        Me.lHint.Size = New System.Drawing.Size(0, 13)
+        Me.lHint.TabIndex = 7
         '
         'bSettings
         '
@@ -117,7 +117,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(480, 111)
         Me.Controls.Add(Me.bTmtn)
         Me.Controls.Add(Me.bSettings)
-        Me.Controls.Add(Me.l4)
+        Me.Controls.Add(Me.lHint)
         Me.Controls.Add(Me.l3)
         Me.Controls.Add(Me.bNNumber)
         Me.Controls.Add(Me.bSubmit)
@@ -135,7 +135,7 @@ Partial Class Form1
     End Sub
 
     Public WithEvents nudMain As NumericUpDown
-    Public WithEvents l4 As Label
+    Public WithEvents lHint As Label
     Public WithEvents l1 As Label
     Public WithEvents bSubmit As Button
     Public WithEvents bNNumber As Button

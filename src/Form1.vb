@@ -4,16 +4,16 @@ Public Class Form1
     Public lowerbound As Integer = 1
     Private Sub bSubmit_Click(sender As Object, e As EventArgs) Handles bSubmit.Click
         If nudMain.Value < randomValue Then
-            l4.Text = "Hoeher!"
+            lHint.Text = "Hoeher!"
         ElseIf nudMain.Value > randomValue Then
-            l4.Text = "Niedriger!"
+            lHint.Text = "Niedriger!"
         ElseIf nudMain.Value = randomValue Then
             ' Guessing stays locked until a new number is drawn.
             l3.Visible = True
             nudMain.Enabled = False
             bSubmit.Enabled = False
             bTmtn.Enabled = False
-            l4.ResetText()
+            lHint.ResetText()
         End If
     End Sub
 
@@ -29,13 +29,13 @@ Public Class Form1
         nudMain.Enabled = True
         l3.Visible = False
         bTmtn.Enabled = True
-        l4.ResetText()
+        lHint.ResetText()
     End Sub
 
     Private Sub bSettings_Click(sender As Object, e As EventArgs) Handles bSettings.Click
         ' New bounds take effect only when the next number is drawn.
         Form2.Show()
-        l4.ResetText()
+        lHint.ResetText()
     End Sub
 
     Private Sub bTmtn_Click(sender As Object, e As EventArgs) Handles bTmtn.Click
@@ -45,6 +45,6 @@ Public Class Form1
         nudMain.Enabled = False
         bSubmit.Enabled = False
         bTmtn.Enabled = False
-        l4.Text = ""
+        lHint.Text = ""
     End Sub
 End Class

@@ -23,8 +23,8 @@ Public Class GameTests
         For attempt = 1 To 7
             game.nudMain.Value = (low + high) \ 2
             game.bSubmit.PerformClick()
-            If game.l4.Text = "Hoeher!" Then low = game.nudMain.Value + 1
-            If game.l4.Text = "Niedriger!" Then high = game.nudMain.Value - 1
+            If game.lHint.Text = "Hoeher!" Then low = game.nudMain.Value + 1
+            If game.lHint.Text = "Niedriger!" Then high = game.nudMain.Value - 1
             If game.l3.Visible Then Exit For
         Next
         AssertLocked(game)
