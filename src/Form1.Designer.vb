@@ -26,7 +26,7 @@ Partial Class Form1
         Me.l1 = New System.Windows.Forms.Label()
         Me.bSubmit = New System.Windows.Forms.Button()
         Me.bNNumber = New System.Windows.Forms.Button()
-        Me.l3 = New System.Windows.Forms.Label()
+        Me.lDone = New System.Windows.Forms.Label()
         Me.lHint = New System.Windows.Forms.Label()
         Me.bSettings = New System.Windows.Forms.Button()
         Me.bTmtn = New System.Windows.Forms.Button()
@@ -71,17 +71,17 @@ Partial Class Form1
         Me.bNNumber.Text = "Neue Zahl!"
         Me.bNNumber.UseVisualStyleBackColor = True
         '
-        'l3
+        'lDone
         '
-        Me.l3.AutoSize = True
-        Me.l3.BackColor = System.Drawing.Color.Black
-        Me.l3.ForeColor = System.Drawing.Color.White
-        Me.l3.Location = New System.Drawing.Point(360, 6)
-        Me.l3.Name = "l3"
-        Me.l3.Size = New System.Drawing.Size(108, 13)
-        Me.l3.TabIndex = 6
-        Me.l3.Text = "Du hast es geschafft!"
-        Me.l3.Visible = False
+        Me.lDone.AutoSize = True
+        Me.lDone.BackColor = System.Drawing.Color.Black
+        Me.lDone.ForeColor = System.Drawing.Color.White
+        Me.lDone.Location = New System.Drawing.Point(360, 6)
+        Me.lDone.Name = "lDone"
+        Me.lDone.Size = New System.Drawing.Size(108, 13)
+        Me.lDone.TabIndex = 6
+        Me.lDone.Text = "Du hast es geschafft!"
+        Me.lDone.Visible = False
         '
         'lHint
         '
@@ -118,7 +118,7 @@ Partial Class Form1
         Me.Controls.Add(Me.bTmtn)
         Me.Controls.Add(Me.bSettings)
         Me.Controls.Add(Me.lHint)
-        Me.Controls.Add(Me.l3)
+        Me.Controls.Add(Me.lDone)
         Me.Controls.Add(Me.bNNumber)
         Me.Controls.Add(Me.bSubmit)
         Me.Controls.Add(Me.l1)
@@ -139,7 +139,7 @@ Partial Class Form1
     Public WithEvents l1 As Label
     Public WithEvents bSubmit As Button
     Public WithEvents bNNumber As Button
-    Public WithEvents l3 As Label
+    Public WithEvents lDone As Label
     Public WithEvents bSettings As Button
     Public WithEvents bTmtn As Button
 End Class

@@ -9,7 +9,7 @@ Public Class Form1
             lHint.Text = "Niedriger!"
         ElseIf nudMain.Value = randomValue Then
             ' Guessing stays locked until a new number is drawn.
-            l3.Visible = True
+            lDone.Visible = True
             nudMain.Enabled = False
             bSubmit.Enabled = False
             bTmtn.Enabled = False
@@ -27,7 +27,7 @@ Public Class Form1
         nudMain.Maximum = upperbound
         bSubmit.Enabled = True
         nudMain.Enabled = True
-        l3.Visible = False
+        lDone.Visible = False
         bTmtn.Enabled = True
         lHint.ResetText()
     End Sub
@@ -41,7 +41,7 @@ Public Class Form1
     Private Sub bTmtn_Click(sender As Object, e As EventArgs) Handles bTmtn.Click
         Dialog1.l2.Text = randomValue
         Dialog1.Show()
-        l3.Visible = True
+        lDone.Visible = True
         nudMain.Enabled = False
         bSubmit.Enabled = False
         bTmtn.Enabled = False

@@ -25,7 +25,7 @@ Public Class GameTests
             game.bSubmit.PerformClick()
             If game.lHint.Text = "Hoeher!" Then low = game.nudMain.Value + 1
             If game.lHint.Text = "Niedriger!" Then high = game.nudMain.Value - 1
-            If game.l3.Visible Then Exit For
+            If game.lDone.Visible Then Exit For
         Next
         AssertLocked(game)
     End Sub
@@ -111,7 +111,7 @@ Public Class GameTests
     End Function
 
     Private Shared Sub AssertLocked(game As Form1)
-        Assert.True(game.l3.Visible)
+        Assert.True(game.lDone.Visible)
         Assert.False(game.nudMain.Enabled)
         Assert.False(game.bSubmit.Enabled)
         Assert.False(game.bTmtn.Enabled)
