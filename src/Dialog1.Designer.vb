@@ -5,23 +5,23 @@ Partial Class Dialog1
     'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Me.l2 = New System.Windows.Forms.Label()
+        Me.lSolution = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'l2
+        'lSolution
         '
-        Me.l2.AutoSize = True
-        Me.l2.Location = New System.Drawing.Point(12, 9)
-        Me.l2.Name = "l2"
-        Me.l2.Size = New System.Drawing.Size(0, 13)
-        Me.l2.TabIndex = 0
+        Me.lSolution.AutoSize = True
+        Me.lSolution.Location = New System.Drawing.Point(12, 9)
+        Me.lSolution.Name = "lSolution"
+        Me.lSolution.Size = New System.Drawing.Size(0, 13)
+        Me.lSolution.TabIndex = 0
         '
         'Dialog1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(184, 31)
-        Me.Controls.Add(Me.l2)
+        Me.Controls.Add(Me.lSolution)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -34,5 +34,5 @@ Partial Class Dialog1
 
     End Sub
 
-    Public WithEvents l2 As Label
+    Public WithEvents lSolution As Label
 End Class

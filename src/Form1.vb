@@ -39,7 +39,7 @@ Public Class Form1
     End Sub
 
     Private Sub bTmtn_Click(sender As Object, e As EventArgs) Handles bTmtn.Click
-        Dialog1.l2.Text = randomValue
+        Dialog1.lSolution.Text = randomValue
         Dialog1.Show()
         lDone.Visible = True
         nudMain.Enabled = False

@@ -99,7 +99,7 @@ Public Class GameTests
     Private Shared Function RevealedNewNumber(game As Form1) As Integer
         game.bNNumber.PerformClick()
         game.bTmtn.PerformClick()
-        Return CInt(MyProject.Forms.Dialog1.l2.Text)
+        Return CInt(MyProject.Forms.Dialog1.lSolution.Text)
     End Function
 
     ' "Einstellungen", then both bounds entered in Form2, not yet saved.
