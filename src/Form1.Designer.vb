@@ -29,7 +29,7 @@ Partial Class Form1
         Me.lDone = New System.Windows.Forms.Label()
         Me.lHint = New System.Windows.Forms.Label()
         Me.bSettings = New System.Windows.Forms.Button()
-        Me.bTmtn = New System.Windows.Forms.Button()
+        Me.bSolution = New System.Windows.Forms.Button()
         CType(Me.nudMain, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -100,22 +100,22 @@ Partial Class Form1
         Me.bSettings.Text = "Einstellungen"
         Me.bSettings.UseVisualStyleBackColor = True
         '
-        'bTmtn
+        'bSolution
         '
-        Me.bTmtn.Enabled = False
-        Me.bTmtn.Location = New System.Drawing.Point(354, 78)
-        Me.bTmtn.Name = "bTmtn"
-        Me.bTmtn.Size = New System.Drawing.Size(114, 23)
-        Me.bTmtn.TabIndex = 9
-        Me.bTmtn.Text = "Sag mir die Loesung!"
-        Me.bTmtn.UseVisualStyleBackColor = True
+        Me.bSolution.Enabled = False
+        Me.bSolution.Location = New System.Drawing.Point(354, 78)
+        Me.bSolution.Name = "bSolution"
+        Me.bSolution.Size = New System.Drawing.Size(114, 23)
+        Me.bSolution.TabIndex = 9
+        Me.bSolution.Text = "Sag mir die Loesung!"
+        Me.bSolution.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(480, 111)
-        Me.Controls.Add(Me.bTmtn)
+        Me.Controls.Add(Me.bSolution)
         Me.Controls.Add(Me.bSettings)
         Me.Controls.Add(Me.lHint)
         Me.Controls.Add(Me.lDone)
@@ -141,5 +141,5 @@ Partial Class Form1
     Public WithEvents bNNumber As Button
     Public WithEvents lDone As Label
     Public WithEvents bSettings As Button
-    Public WithEvents bTmtn As Button
+    Public WithEvents bSolution As Button
 End Class

@@ -12,7 +12,7 @@ Public Class Form1
             lDone.Visible = True
             nudMain.Enabled = False
             bSubmit.Enabled = False
-            bTmtn.Enabled = False
+            bSolution.Enabled = False
             lHint.ResetText()
         End If
     End Sub
@@ -28,7 +28,7 @@ Public Class Form1
         bSubmit.Enabled = True
         nudMain.Enabled = True
         lDone.Visible = False
-        bTmtn.Enabled = True
+        bSolution.Enabled = True
         lHint.ResetText()
     End Sub
 
@@ -38,13 +38,13 @@ Public Class Form1
         lHint.ResetText()
     End Sub
 
-    Private Sub bTmtn_Click(sender As Object, e As EventArgs) Handles bTmtn.Click
+    Private Sub bSolution_Click(sender As Object, e As EventArgs) Handles bSolution.Click
         Dialog1.lSolution.Text = randomValue
         Dialog1.Show()
         lDone.Visible = True
         nudMain.Enabled = False
         bSubmit.Enabled = False
-        bTmtn.Enabled = False
+        bSolution.Enabled = False
         lHint.Text = ""
     End Sub
 End Class

@@ -98,7 +98,7 @@ Public Class GameTests
     ' "Neue Zahl!", then "Sag mir die Loesung!": the number that Dialog1 shows.
     Private Shared Function RevealedNewNumber(game As Form1) As Integer
         game.bNNumber.PerformClick()
-        game.bTmtn.PerformClick()
+        game.bSolution.PerformClick()
         Return CInt(MyProject.Forms.Dialog1.lSolution.Text)
     End Function
 
@@ -114,7 +114,7 @@ Public Class GameTests
         Assert.True(game.lDone.Visible)
         Assert.False(game.nudMain.Enabled)
         Assert.False(game.bSubmit.Enabled)
-        Assert.False(game.bTmtn.Enabled)
+        Assert.False(game.bSolution.Enabled)
     End Sub
 
     ' Clicks the button and closes the modal box it shows, from a timer that runs in the box's loop.
